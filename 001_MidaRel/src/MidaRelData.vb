@@ -1,0 +1,3 @@
+Option Strict On
+Partial Class MidaRelData
+End Class
