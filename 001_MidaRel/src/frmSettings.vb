@@ -220,12 +220,12 @@ Public Partial Class frmSettings
             lblClickOnce.Text = My.Resources.IsNotClickOnce
         End If
 
-        Dim dbProgramFiles As Tools.IO.Path, _
-            dbUser As Tools.IO.Path, _
-            dbShared As Tools.IO.Path
+        Dim dbProgramFiles As Tools.IOt.Path, _
+            dbUser As Tools.IOt.Path, _
+            dbShared As Tools.IOt.Path
         ' The empty string is passed because only the fixed locations are shown on these buttons.
         dbProgramFiles = Misc.StorageLocation(enmDatabaseLocations.ProgramFiles, "")
-        ' cmdPath_Click casts Tag back to Tools.IO.Path, so this value must stay that type.
+        ' cmdPath_Click casts Tag back to Tools.IOt.Path, so this value must stay that type.
         ' Otherwise the cast fails inside the Try and the button silently does nothing.
         cmdDBProgramFiles.Tag = dbProgramFiles - 1
         totHelp.SetToolTip(cmdDBProgramFiles, dbProgramFiles.Path + vbCrLf + My.Resources.ClickForBrowse)
@@ -238,9 +238,9 @@ Public Partial Class frmSettings
         cmdDBShared.Tag = dbShared - 1
         totHelp.SetToolTip(cmdDBShared, dbShared.Path + vbCrLf + My.Resources.ClickForBrowse)
 
-        Dim iconProgramFiles As Tools.IO.Path, _
-            iconsUser As Tools.IO.Path, _
-            iconsShared As Tools.IO.Path
+        Dim iconProgramFiles As Tools.IOt.Path, _
+            iconsUser As Tools.IOt.Path, _
+            iconsShared As Tools.IOt.Path
         iconProgramFiles = Misc.IconsLocation(enmDatabaseLocations.ProgramFiles, "")
         cmdIcoProgramFiles.Tag = iconProgramFiles
         totHelp.SetToolTip(cmdIcoProgramFiles, iconProgramFiles.Path + vbCrLf + My.Resources.ClickForBrowse)
@@ -284,12 +284,12 @@ Public Partial Class frmSettings
 
         Try
             ' The path is quoted so a folder with spaces reaches the program as one argument.
-            Process.Start(Command, """" + CType(CType(sender, Button).Tag, Tools.IO.Path).Path + """")
+            Process.Start(Command, """" + CType(CType(sender, Button).Tag, Tools.IOt.Path).Path + """")
         Catch
             Try
                 ' This fallback lets the shell open the folder with its default handler. Any
                 ' failure here is swallowed and the click does nothing.
-                Process.Start(CType(CType(sender, Button).Tag, Tools.IO.Path).Path)
+                Process.Start(CType(CType(sender, Button).Tag, Tools.IOt.Path).Path)
             Catch
             End Try
         End Try

@@ -53,7 +53,8 @@ Module Misc
                 Return IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData(DataDirectory)), MidaRelsdf)
             Case enmDatabaseLocations.User
                 If My.Application.IsNetworkDeployed Then
-                    Return IO.Path.Combine(My.Application.Deployment.DataDirectory, MidaRelsdf)
+                    ' Late bound, so a runtime without ClickOnce (Mono) can still compile this method.
+                    Return IO.Path.Combine(CObj(My.Application).Deployment.DataDirectory, MidaRelsdf)
                 Else
                     Return IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, MidaRelsdf)
                 End If
@@ -85,7 +86,7 @@ Module Misc
                 Return IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData(DataDirectory)), Icons)
             Case enmDatabaseLocations.User
                 If My.Application.IsNetworkDeployed Then
-                    Return IO.Path.Combine(My.Application.Deployment.DataDirectory, Icons)
+                    Return IO.Path.Combine(CObj(My.Application).Deployment.DataDirectory, Icons)
                 Else
                     Return IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, Icons)
                 End If

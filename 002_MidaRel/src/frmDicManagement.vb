@@ -20,9 +20,9 @@ Public Class frmDicManagement
         'add default images back
         Me.imlIconsLarge.Images.Add(DefaultImage, LargeDefault)
         Me.imlIconsSmall.Images.Add(DefaultImage, SmallDefault)
-        Dim taDictionary As New dsDicManagementTableAdapters.taDictionary
+        Dim taDictionary As New MidaRelDataTableAdapters.taDictionary
 
-        For Each Row As dsDicManagement.DictionaryRow In taDictionary.GetData
+        For Each Row As MidaRelData.DictionaryRow In taDictionary.GetData
             With Me.lvwDics.Items.Add(Row.NameE)
                 .SubItems.Add(Row.Name1)
                 .SubItems.Add(Row.Name2)
@@ -68,7 +68,7 @@ Public Class frmDicManagement
     End Sub
 #End Region
 
-    Private Sub ShowDetails(ByVal Dictionary As dsDicManagement.DictionaryRow)
+    Private Sub ShowDetails(ByVal Dictionary As MidaRelData.DictionaryRow)
         'have to clear these pictures because Framework seems not to release reference to them
         Me.picDicIco.Image = Nothing
         Me.picIco1.Image = Nothing
@@ -173,7 +173,7 @@ Public Class frmDicManagement
         Me.EditMode = False
 
         If Me.lvwDics.SelectedItems.Count > 0 Then
-            ShowDetails(DirectCast(Me.lvwDics.SelectedItems(0).Tag, dsDicManagement.DictionaryRow))
+            ShowDetails(DirectCast(Me.lvwDics.SelectedItems(0).Tag, MidaRelData.DictionaryRow))
         Else
             ShowDetails(Nothing)
         End If
@@ -276,8 +276,8 @@ Public Class frmDicManagement
     ''' offending box. There must be a selected item.
     ''' </summary>
     Private Function SaveChanges() As Boolean
-        Dim taDictionary As New dsDicManagementTableAdapters.taDictionary
-        Dim RowData As dsDicManagement.DictionaryRow = Me.lvwDics.SelectedItems(0).Tag
+        Dim taDictionary As New MidaRelDataTableAdapters.taDictionary
+        Dim RowData As MidaRelData.DictionaryRow = Me.lvwDics.SelectedItems(0).Tag
 
         Try
             ' An e-mail is required and must match MailMatch, while the web page below is
@@ -474,14 +474,14 @@ Public Class frmDicManagement
             ' This runs on every exit, including failed validation. The Tag is replaced by a fresh
             ' copy from the database, which discards any fields already written into RowData. The
             ' text boxes keep what the user typed, so it can be corrected.
-            Me.lvwDics.SelectedItems(0).Tag = taDictionary.GetDataByID(RowData.ID)(0)
+            Me.lvwDics.SelectedItems(0).Tag = taDictionary.GetByID(RowData.ID)(0)
             ' Only the column texts are refreshed; the item's icon stays as it was loaded.
             UpdateRow(Me.lvwDics.SelectedItems(0))
         End Try
     End Function
 
     Private Sub UpdateRow(ByVal Row As ListViewItem)
-        With DirectCast(Row.Tag, dsDicManagement.DictionaryRow)
+        With DirectCast(Row.Tag, MidaRelData.DictionaryRow)
             ' Column Index is the position in the Columns collection, not the display order. It
             ' therefore still matches SubItems after the user reorders columns. This relies on
             ' LoadDictionaries adding sub-items in the same order as the columns.

@@ -39,11 +39,6 @@ Public Class frmFirstRun
         End If
     End Sub
 
-    Private Sub frmFirstRun_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        ' Any close not made through Finish reports Cancel to the caller.
-        DialogResult = Windows.Forms.DialogResult.Cancel
-    End Sub
-
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         AllowClose = True
         Me.Close()
@@ -68,10 +63,10 @@ Public Class frmFirstRun
         ' Add any initialization after the InitializeComponent() call.
 
         ' Set text for texts
-        rtbWellcome.Rtf = My.Resources.WizardTexts.Wellcome
-        rtbDatabase.Rtf = My.Resources.WizardTexts.DBLocation
-        rtbIco.Rtf = My.Resources.WizardTexts.ICOLocation
-        rtbCompleted.Rtf = My.Resources.WizardTexts.Completed
+        rtbWellcome.Rtf = Global.My.Resources.WizardTexts.Wellcome
+        rtbDatabase.Rtf = Global.My.Resources.WizardTexts.DBLocation
+        rtbIco.Rtf = Global.My.Resources.WizardTexts.ICOLocation
+        rtbCompleted.Rtf = Global.My.Resources.WizardTexts.Completed
 
         ' Set labels
         lblClickOnce.Text = If(My.Application.IsNetworkDeployed, My.Resources.Resources.IsClickOnce, My.Resources.Resources.IsNotClickOnce)

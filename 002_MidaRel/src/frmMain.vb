@@ -515,7 +515,7 @@ Partial Public Class frmMain
             Select Case True
                 Case tmiSrchContains.Checked : Return SearchMode.Contains
                 Case tmiSrchExact.Checked : Return SearchMode.Exact
-                Case Else : Return SearchMode.Starts
+                Case Else : Return SearchMode.Begins
             End Select
         End Get
         Set(ByVal value As SearchMode)

@@ -1,6 +1,6 @@
 #Region " Imports "
 
-Imports Tools.IO
+Imports Tools.IOt
 Imports System.Xml
 Imports System.Data.SqlServerCe
 Imports MidaRel.MidaRelData

@@ -43,6 +43,17 @@ LK = Search & "%"
     Return GetBySearch(FromLng.ToLower, ToLng.ToLower, FilterLK, FromLng.ToLower, ToLng.ToLower, FilterLK, Search, Search, LK, LK)
 End Function
 
+''' <summary>
+''' As GetBySearch, but matches and ranks the words by their Latin form.
+''' </summary>
+<System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Select, False)> _
+Public Overloads Function GetBySearchLatin(ByVal FromLng As String, ByVal ToLng As String, ByVal Search As String, ByVal Mode As SearchMode) As MidaRelData.WordDataTable
+    Dim FilterLK As String = Search
+    If Mode = SearchMode.Begins Then FilterLK = Search & "%"
+    If Mode = SearchMode.Contains Then FilterLK = "%" & Search & "%"
+    Return GetBySearchLatin(FromLng.ToLower, ToLng.ToLower, FilterLK, FromLng.ToLower, ToLng.ToLower, FilterLK, Search, Search, Search & "%", Search & "%")
+End Function
+
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Fill, false)> _
     Public Overloads Function FillByWordTranslations(ByVal DataTable As MidaRelData.WordDataTable, ByVal Src As Integer, ByVal TargLang As Byte) As Integer
         ' The values go in twice because the query unions links with the word on either side of

@@ -28,6 +28,18 @@ Namespace My
                 Me.ConnectionString = Misc.ConnectionString()
             End Select
         End Sub
+
+        ''' <summary>
+        ''' Mono keeps one settings file for every version of the program, so there are no settings
+        ''' of a previous version to find; its own GetPreviousVersion is not implemented.
+        ''' </summary>
+        Public Shadows Function GetPreviousVersion(ByVal propertyName As String) As Object
+            Try
+                Return MyBase.GetPreviousVersion(propertyName)
+            Catch ex As NotImplementedException
+                Return Nothing
+            End Try
+        End Function
     End Class
 
 End Namespace

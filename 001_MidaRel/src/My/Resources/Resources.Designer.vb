@@ -466,5 +466,537 @@ Namespace My.Resources
                 Return ResourceManager.GetString("YouWillBeAskedForAnotherDatabaseFile", resourceCulture)
             End Get
         End Property
+        
+        Friend ReadOnly Property AuthorsNickMustBeFilledIn() As String
+            Get
+                Return ResourceManager.GetString("AuthorsNickMustBeFilledIn", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ChangingScript() As String
+            Get
+                Return ResourceManager.GetString("ChangingScript", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property CheckDestinationPermision() As String
+            Get
+                Return ResourceManager.GetString("CheckDestinationPermision", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ConnectionError() As String
+            Get
+                Return ResourceManager.GetString("ConnectionError", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property CopyIcons() As String
+            Get
+                Return ResourceManager.GetString("CopyIcons", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DatabaseFileProvided() As String
+            Get
+                Return ResourceManager.GetString("DatabaseFileProvided", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ErrorWhileCopyingDatabaseFile() As String
+            Get
+                Return ResourceManager.GetString("ErrorWhileCopyingDatabaseFile", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ErrorWhileUpdatingDictionaryInfo() As String
+            Get
+                Return ResourceManager.GetString("ErrorWhileUpdatingDictionaryInfo", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property FailedToCreateIconsDirectory() As String
+            Get
+                Return ResourceManager.GetString("FailedToCreateIconsDirectory", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property NoDatabaseFileProvided() As String
+            Get
+                Return ResourceManager.GetString("NoDatabaseFileProvided", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property NoLocationSelected() As String
+            Get
+                Return ResourceManager.GetString("NoLocationSelected", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property TestConnectionToSelectedDatabaseFileFailed() As String
+            Get
+                Return ResourceManager.GetString("TestConnectionToSelectedDatabaseFileFailed", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ThereWasAnErrorDuringCopyingIcons() As String
+            Get
+                Return ResourceManager.GetString("ThereWasAnErrorDuringCopyingIcons", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ThereWereSomeErrorDuringCopyingIcons() As String
+            Get
+                Return ResourceManager.GetString("ThereWereSomeErrorDuringCopyingIcons", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property WordsIn() As String
+            Get
+                Return ResourceManager.GetString("WordsIn", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property YouMustSelectALocationOfDatabase() As String
+            Get
+                Return ResourceManager.GetString("YouMustSelectALocationOfDatabase", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Noun() As String
+            Get
+                Return ResourceManager.GetString("Noun", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Noun_sh() As String
+            Get
+                Return ResourceManager.GetString("Noun_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Adjective() As String
+            Get
+                Return ResourceManager.GetString("Adjective", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Adjective_sh() As String
+            Get
+                Return ResourceManager.GetString("Adjective_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Pronoun() As String
+            Get
+                Return ResourceManager.GetString("Pronoun", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Pronoun_sh() As String
+            Get
+                Return ResourceManager.GetString("Pronoun_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Numeral() As String
+            Get
+                Return ResourceManager.GetString("Numeral", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Numeral_sh() As String
+            Get
+                Return ResourceManager.GetString("Numeral_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Verb() As String
+            Get
+                Return ResourceManager.GetString("Verb", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Verb_sh() As String
+            Get
+                Return ResourceManager.GetString("Verb_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Adverb() As String
+            Get
+                Return ResourceManager.GetString("Adverb", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Adverb_sh() As String
+            Get
+                Return ResourceManager.GetString("Adverb_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Preposition() As String
+            Get
+                Return ResourceManager.GetString("Preposition", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Preposition_sh() As String
+            Get
+                Return ResourceManager.GetString("Preposition_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Conjuction() As String
+            Get
+                Return ResourceManager.GetString("Conjuction", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Conjuction_sh() As String
+            Get
+                Return ResourceManager.GetString("Conjuction_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Particle() As String
+            Get
+                Return ResourceManager.GetString("Particle", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Particle_sh() As String
+            Get
+                Return ResourceManager.GetString("Particle_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Interjection() As String
+            Get
+                Return ResourceManager.GetString("Interjection", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Interjection_sh() As String
+            Get
+                Return ResourceManager.GetString("Interjection_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Phrase() As String
+            Get
+                Return ResourceManager.GetString("Phrase", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Phrase_sh() As String
+            Get
+                Return ResourceManager.GetString("Phrase_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Article() As String
+            Get
+                Return ResourceManager.GetString("Article", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Article_sh() As String
+            Get
+                Return ResourceManager.GetString("Article_sh", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property AboutInfo() As String
+            Get
+                Return ResourceManager.GetString("AboutInfo", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property LicenseInfo() As String
+            Get
+                Return ResourceManager.GetString("LicenseInfo", resourceCulture)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property CodePlex() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("CodePlex", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property VisualStudio2005() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("VisualStudio2005", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property ĐTools() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ĐTools", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Vista() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Vista", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property WXP() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("WXP", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property SQLCE() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SQLCE", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property NETFramework() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("NETFramework", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property XML() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("XML", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property MSDNAA() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MSDNAA", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Start() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Start", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Exact() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Exact", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Contains() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Contains", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Ж() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Ж", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property MidaRel() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MidaRel", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property ClickOnce() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ClickOnce", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property NoClickOnce() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("NoClickOnce", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Noun_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Noun_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Adjective_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Adjective_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Pronoun_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Pronoun_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Numeral_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Numeral_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Verb_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Verb_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Adverb_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Adverb_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Preposition_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Preposition_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Conjuction_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Conjuction_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Particle_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Particle_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Interjection_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Interjection_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Phrase_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Phrase_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Article_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Article_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
