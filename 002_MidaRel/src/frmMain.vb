@@ -32,6 +32,8 @@ Partial Public Class frmMain
     Sub New()
         ' This call is required by the Windows Form Designer.
         InitializeComponent() 
+        ' Mono sizes a tool strip text box by its text, so an empty search box would have no width.
+        ttxSearch.TextBox.MinimumSize = ttxSearch.Size
 
         ' Add any initialization after the InitializeComponent() call.
         Me.Text = My.Application.Info.Title & " " & My.Application.Info.Version.ToString & " " & VInfo
