@@ -50,6 +50,8 @@ Public Class frmSimple
 
     Private Sub frmSimple_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim XMLdoc As XmlDocument
+        ' Mono lays the steps out taller than designed; scrolling keeps every step's buttons reachable.
+        tlpMain.AutoScroll = True
 
         ' Shows the form before the file dialog opens, so the wizard is already visible behind it.
         Me.Show()
