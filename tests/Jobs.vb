@@ -22,8 +22,7 @@ Public Class Jobs
     <Fact>
     Public Sub FirstStart_CopiesEmptyDatabaseAndCreatesIconsFolder()
         NewDatabase()
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "midarel-" & Guid.NewGuid.ToString("N"))
-        IO.Directory.CreateDirectory(Folder)
+        Dim Folder As String = NewFolder()
         Using F As New frmFirstRun
             F.optLocUserDefined.Checked = True
             F.txtLocUserDefined.Text = IO.Path.Combine(Folder, "My.sdf")
@@ -198,8 +197,7 @@ Public Class Jobs
     <Fact>
     Public Sub Settings_ShowsAndSavesTheLocations()
         NewDatabase()
-        Dim Icons As String = IO.Path.Combine(IO.Path.GetTempPath(), "midarel-" & Guid.NewGuid.ToString("N"))
-        IO.Directory.CreateDirectory(Icons)
+        Dim Icons As String = NewFolder()
         Using F As New frmSettings
             Click(F, "frmSettings_Load")
             Assert.True(F.optLocUserDefined.Checked)

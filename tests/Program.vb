@@ -13,7 +13,7 @@ Friend Module Program
     ''' </summary>
     Friend Function NewDatabase() As String
         AppDomain.CurrentDomain.SetData("DataDirectory", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppData"))
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "midarel-" & Guid.NewGuid.ToString("N"))
+        Dim Folder As String = NewFolder()
         IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Icons"))
         Dim File As String = IO.Path.Combine(Folder, "MidaRel.sdf")
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppData", "Empty.sdf"), File)
@@ -25,6 +25,10 @@ Friend Module Program
             .SearchMode = MidaRelDataTableAdapters.taWord.SearchMode.Begins
         End With
         Return File
+    End Function
+
+    Friend Function NewFolder() As String
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "midarel-" & Guid.NewGuid.ToString("N"))).FullName
     End Function
 
     Friend Function Load(ByVal Name As String) As ImportExport.Simple.Dictionary

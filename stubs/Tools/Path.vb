@@ -69,10 +69,6 @@ Namespace IOt
             Return AllCopied
         End Function
 
-        Public Overrides Function ToString() As String
-            Return Path
-        End Function
-
         Public Class SystemPaths
             Public Shared ReadOnly Property AllUsersApplicationData As Path
                 Get
