@@ -221,6 +221,9 @@ Public Class Jobs
             Assert.Equal("Croatian-English", F.txtNameE.Text)
             Assert.Equal("5", F.lblIn1Cnt.Text)
             Assert.Equal("6", F.lblIn2Cnt.Text)
+            ' The details keep their height, so the list and the basic info stay in view.
+            Application.DoEvents()
+            Assert.True(F.lvwDics.Height > 100 AndAlso F.txtNameE.Bottom < F.fraBasic.Height)
             Click(F, "cmdEdit_Click")
             F.txtVersion.Text = "1.1"
             Assert.True(CBool(Run(F, "SaveChanges")))
@@ -235,6 +238,7 @@ Public Class Jobs
             F.Show()
             Assert.Equal("MidaRel", F.lblAppTitle.Text)
             Assert.Equal(Misc.VInfo, F.lblRelease.Text)
+            Assert.EndsWith("MidaRel.exe", F.lblPath.Text)
             Assert.Contains("dictionary program", F.rtbAbout.Text)
             Assert.Equal(2, F.llbCodePlex.Links.Count + F.llbJaltario.Links.Count)
             Click(F, "cmdOK_Click")

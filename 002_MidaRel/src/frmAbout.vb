@@ -10,7 +10,7 @@ Public Class frmAbout
         lblVersion.Text = My.Application.Info.Version.ToString
         lblRelease.Text = Misc.VInfo
         lblAuthor.Text = My.Application.Info.CompanyName
-        lblPath.Text = System.Reflection.Assembly.GetCallingAssembly.Location
+        lblPath.Text = System.Reflection.Assembly.GetExecutingAssembly.Location
         ' Both resources must hold RTF markup, since assigning plain text to Rtf throws.
         rtbLicense.Rtf = My.Resources.LicenseInfo
         rtbAbout.Rtf = My.Resources.AboutInfo

@@ -62,6 +62,9 @@ Public Class frmDicManagement
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' Mono grows an auto-sized group whose table fills it on every layout; these two keep their designed height.
+        Me.tlpBasicInfo.Dock = DockStyle.Top
+        Me.fraDetails.AutoSize = False
         LoadDictionaries()
         ' No item is selected yet, so this clears the details and disables the frame.
         Me.lvwDics_SelectedIndexChanged(Me.lvwDics, EventArgs.Empty)

@@ -50,7 +50,13 @@ Public Class frmSimple
 
     Private Sub frmSimple_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim XMLdoc As XmlDocument
-        ' Mono lays the steps out taller than designed; scrolling keeps every step's buttons reachable.
+        ' Mono grows an auto-sized group whose table fills it on every layout; docked to the top, each step keeps its rows' height.
+        tlpStep1.Dock = DockStyle.Top
+        tlpStep2.Dock = DockStyle.Top
+        tlpStep3.Dock = DockStyle.Top
+        tlpStep4.Dock = DockStyle.Top
+        ' Windows gives the table's spare height to its last row, where Close is; Mono does not, so that row fits its step.
+        tlpMain.RowStyles(3).SizeType = SizeType.AutoSize
         tlpMain.AutoScroll = True
 
         ' Shows the form before the file dialog opens, so the wizard is already visible behind it.
