@@ -173,7 +173,7 @@ Public Class Jobs
             Click(F, "tsbNative_Click")
             Assert.Equal("kuca", F.tvwMain.Nodes(0).Text)
             Assert.Equal("house", F.tvwMain.Nodes(0).Nodes(1).Text)
-            Assert.Equal("kućica", Search(F, "kucic")(0).Text)
+            Assert.Equal("kucica", Search(F, "kucic")(0).Text)
         End Using
     End Sub
 
@@ -221,6 +221,7 @@ Public Class Jobs
             Assert.Equal("Croatian-English", F.txtNameE.Text)
             Assert.Equal("5", F.lblIn1Cnt.Text)
             Assert.Equal("6", F.lblIn2Cnt.Text)
+            Assert.Equal(Cursors.Hand, F.txtAuthEMail.Cursor)
             ' The details keep their height, so the list and the basic info stay in view.
             Application.DoEvents()
             Assert.True(F.lvwDics.Height > 100 AndAlso F.txtNameE.Bottom < F.fraBasic.Height)

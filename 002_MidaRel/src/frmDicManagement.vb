@@ -171,15 +171,16 @@ Public Class frmDicManagement
 
 #Region "Form events"
     Private Sub lvwDics_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwDics.SelectedIndexChanged
-        ' This also re-enables cmdEdit. Any pending edit has already been saved by
-        ' fraDetails_Validating when focus left the frame.
-        Me.EditMode = False
-
         If Me.lvwDics.SelectedItems.Count > 0 Then
             ShowDetails(DirectCast(Me.lvwDics.SelectedItems(0).Tag, MidaRelData.DictionaryRow))
         Else
             ShowDetails(Nothing)
         End If
+
+        ' This also re-enables cmdEdit, and comes after ShowDetails so the filled e-mail and web
+        ' boxes show as links. Any pending edit has already been saved by fraDetails_Validating
+        ' when focus left the frame.
+        Me.EditMode = False
     End Sub
 
 #Region "Edit mode"

@@ -285,7 +285,7 @@ Partial Public Class frmMain
             End If
 
             For Each row As MidaRelData.WordRow In tbl
-                Dim t1 As TreeNode = tvwMain.Nodes.Add(row.Native)
+                Dim t1 As TreeNode = tvwMain.Nodes.Add(If(row.Latin <> "" AndAlso Not tsbNative.Checked, row.Latin, row.Native))
                 t1.ImageKey = If(row.LngCode = Lang1Code, "Lng1", "Lng2")
                 t1.SelectedImageKey = t1.ImageKey
                 t1.Tag = row
