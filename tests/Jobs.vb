@@ -67,13 +67,18 @@ Public Class Jobs
     <Fact>
     Public Sub Import_StoresDictionaryWordsLinksAndIcons()
         NewDatabase()
-        Assert.Equal(0, CInt(Import("hr-en.xml")))
+        For Each Icon As String In {"dic.ico", "hr.ico", "en.ico"}
+            IO.File.WriteAllText(Misc.IconFolder + Icon, "old")
+        Next
+        ' Each "overwrite icon?" is answered Yes.
+        Answering(Sub(W) If W.GetType().Name = "MessageBoxForm" Then W.DialogResult = DialogResult.Yes,
+                  Sub() Assert.Equal(0, CInt(Import("hr-en.xml"))))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Dictionary WHERE [Primary] = 1 AND PriICO1 = 'hr.ico' AND OrigSource = 'Old book'"))
         Assert.Equal(5L, Scalar("SELECT COUNT(*) FROM Word WHERE Lang = 1"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Relation WHERE Type = 2"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Relation WHERE Type = 1"))
         For Each Icon As String In {"dic.ico", "hr.ico", "en.ico"}
-            Assert.True((Misc.IconFolder + Icon).IsFile, Icon)
+            Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Data, Icon)), IO.File.ReadAllBytes(Misc.IconFolder + Icon))
         Next
     End Sub
 

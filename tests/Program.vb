@@ -42,6 +42,8 @@ Friend Module Program
     ''' <summary>Imports a file of tests/data through frmSimple's import.</summary>
     Friend Function Import(ByVal Name As String, Optional ByVal Worker As ComponentModel.BackgroundWorker = Nothing) As Object
         Using F As New ImportExport.frmSimple
+            ' Its questions are invoked on the window, which the program has shown by then.
+            Dim Window As IntPtr = F.Handle
             Return Run(F, "ImportDictionary", Load(Name), If(Worker, New ComponentModel.BackgroundWorker With {.WorkerReportsProgress = True}))
         End Using
     End Function
@@ -56,6 +58,18 @@ Friend Module Program
 
     Friend Sub Click(ByVal Form As Object, ByVal Handler As String, Optional ByVal Sender As Object = Nothing)
         Run(Form, Handler, If(Sender, Form), EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action while a timer hands each open window to Answer, which answers the modal ones it
+    ''' knows as a user would.
+    ''' </summary>
+    Friend Sub Answering(ByVal Answer As Action(Of Form), ByVal Action As Action)
+        Using T As New Timer With {.Interval = 200}
+            AddHandler T.Tick, Sub() Array.ForEach(Application.OpenForms.Cast(Of Form).ToArray(), Answer)
+            T.Start()
+            Action()
+        End Using
     End Sub
 
     Friend Function Scalar(ByVal Sql As String) As Long

@@ -49,20 +49,21 @@ Namespace IOt
         End Property
 
         ''' <summary>
-        ''' Copies a file, or a folder with all it holds. False when some files of a folder could
-        ''' not be copied; a file that fails throws.
+        ''' Copies a file, or a folder with all it holds, over any file of the same name (callers ask
+        ''' before). A file that fails throws; with ContinueOnError a folder's entry that fails is
+        ''' skipped and the answer is False.
         ''' </summary>
-        Public Function Copy(ByVal Target As Path, ByVal Overwrite As Boolean) As Boolean
+        Public Function Copy(ByVal Target As Path, ByVal ContinueOnError As Boolean) As Boolean
             If IsFile Then
-                IO.File.Copy(Path, Target.Path, Overwrite)
+                IO.File.Copy(Path, Target.Path, True)
                 Return True
             End If
             Dim AllCopied As Boolean = True
             IO.Directory.CreateDirectory(Target.Path)
             For Each Entry As String In IO.Directory.GetFileSystemEntries(Path)
                 Try
-                    If Not New Path(Entry).Copy(Target + IO.Path.GetFileName(Entry), Overwrite) Then AllCopied = False
-                Catch
+                    If Not New Path(Entry).Copy(Target + IO.Path.GetFileName(Entry), ContinueOnError) Then AllCopied = False
+                Catch When ContinueOnError
                     AllCopied = False
                 End Try
             Next
