@@ -200,16 +200,24 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub Settings_ShowsAndSavesTheLocations()
+    Public Sub Settings_ShowsSavesAndReloadsThePairs()
         NewDatabase()
         Dim Icons As String = NewFolder()
-        Using F As New frmSettings
-            Click(F, "frmSettings_Load")
-            Assert.True(F.optLocUserDefined.Checked)
-            Assert.Equal(Global.MidaRel.My.MySettings.Default.StorageUserDefinedLocation, F.txtLocUserDefined.Text)
-            F.txtIcoUserDefined.Text = Icons
-            Assert.True(CBool(Run(F, "StoreData")))
+        Dim Shown As String = Nothing
+        Using F As frmMain = MainWindow()
+            Import("hr-en.xml")
+            Answering(Sub(W)
+                          If TypeOf W Is frmSettings AndAlso W.Visible Then
+                              With CType(W, frmSettings)
+                                  If .optLocUserDefined.Checked Then Shown = .txtLocUserDefined.Text
+                                  .txtIcoUserDefined.Text = Icons
+                                  .cmdOK.PerformClick()
+                              End With
+                          End If
+                      End Sub, Sub() Click(F, "tmiSettings_Click"))
+            Assert.Equal("hr - en", F.tscLanguages.Text)
         End Using
+        Assert.Equal(Global.MidaRel.My.MySettings.Default.StorageUserDefinedLocation, Shown)
         Assert.Equal(Icons, Global.MidaRel.My.MySettings.Default.IconUserDefinedLocation)
         Assert.Equal(Icons, CStr(Misc.IconFolder))
     End Sub

@@ -500,7 +500,6 @@ Partial Class frmSettings
         Me.cmdOK.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.cmdOK.AutoSize = True
         Me.cmdOK.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Location = New System.Drawing.Point(3, 3)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(32, 23)

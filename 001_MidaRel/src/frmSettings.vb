@@ -69,7 +69,7 @@ Public Partial Class frmSettings
             If StoreData() Then
                 My.Settings.Save()
                 CloseOK = True
-                Me.Close()
+                Me.DialogResult = DialogResult.OK
             End If
         End If
     End Sub

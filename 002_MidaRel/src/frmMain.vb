@@ -14,11 +14,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub tmiSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmiSettings.Click
-        Dim F As New frmSettings
-        If F.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' Combinations are reloaded only when settings were confirmed with OK.
-            LoadCombinations()
-        End If
+        Using F As New frmSettings
+            If F.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' Combinations are reloaded only when settings were confirmed with OK.
+                LoadCombinations()
+            End If
+        End Using
     End Sub
 
     Private Sub SetTitle(ByVal L1 As String, ByVal L2 As String, ByVal Icon As Drawing.Icon)
