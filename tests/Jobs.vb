@@ -61,6 +61,10 @@ Public Class Jobs
         Using F As frmMain = MainWindow()
             Assert.Equal({"en - de", "hr - en"}, F.tscLanguages.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray())
             Assert.True(F.ttxSearch.Enabled)
+            Assert.Equal("en > de", F.tslDirection.Text)
+            ' The user's pick: Down in the pair list.
+            Run(F.tscLanguages.ComboBox, "OnKeyDown", New KeyEventArgs(Keys.Down))
+            Assert.Equal("hr > en", F.tslDirection.Text)
         End Using
     End Sub
 

@@ -129,7 +129,9 @@ Partial Public Class frmMain
 #End Region
 
 #Region " Combination Changed (tscLanguages_TextChanged) "
-    Private Sub tscLanguages_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscLanguages.TextChanged
+    Private Sub tscLanguages_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscLanguages.SelectedIndexChanged
+        ' Items.Clear in LoadCombinations leaves no pair selected.
+        If tscLanguages.SelectedItem Is Nothing Then Exit Sub
         With CType(tscLanguages.SelectedItem, MidaRelData.CombinationRow)
             tmiDir12.Text = .Lang1Code & " > " & .Lang2Code
             tmiDir21.Text = .Lang2Code & " > " & .Lang1Code
