@@ -142,8 +142,18 @@ Public Class Jobs
     <Fact>
     Public Sub Direction_SwapsLanguagesAndClearsResults()
         NewDatabase()
-        Import("hr-en.xml")
         Using F As frmMain = MainWindow()
+            ' Imported while the window is open, as Tools > Import does; en has an icon and de has
+            ' none, so the direction button changes its width.
+            Import("hr-en.xml")
+            Import("en-de.xml")
+            Run(F, "LoadCombinations")
+            For i As Integer = 1 To 2
+                Click(F, "tmiDir_Click", F.tslDirection)
+                Application.DoEvents()
+                Assert.True(F.tsbNative.Placement = ToolStripItemPlacement.Main AndAlso F.tsbNative.Bounds.Left >= F.tsbSearchType.Bounds.Right)
+            Next
+            F.tscLanguages.SelectedIndex = 1
             Search(F, "kuća")
             Click(F, "tmiDir_Click", F.tmiDir21)
             Assert.Equal(0, F.tvwMain.Nodes.Count)
