@@ -39,6 +39,15 @@ Public Class Rules
         Assert.Null(Dic.Primary)
         Assert.Null(Dic.Original)
         Assert.Equal(New Date(2008, 1, 2), Dic.Date)
+
+        ' Related pairs, in a word and in the pair, keep their own words, notes and links.
+        Dic = Read("<Dictionary>" & Info & "<pair><W1 N='a'><rel rel='phrase'><relatedword><W1 N='a b'><note>n</note><rel rel='seealso'><relw word='z' /></rel></W1><W2 N='c d' /></relatedword></rel></W1><W2 N='c' /><rel rel='seealso'><relatedword><W1 N='e' /><W2 N='f' /></relatedword></rel></pair></Dictionary>")
+        Assert.Equal({"a b - c d", "e - f", "a - c"}, Dic.Pairs.Select(Function(p) p.ToString()).ToArray())
+        Dim Outer As Simple.Dictionary.TranslationPair = Dic.Pairs(2)
+        Assert.Equal({1, 1}, {Outer.Words1.Count, Outer.Words2.Count})
+        Assert.Null(Outer.Words1(0).Note)
+        Assert.Equal({"a b", "e"}, Outer.Words1(0).Relations.Select(Function(r) r.Word).ToArray())
+        Assert.Equal({"z"}, Dic.Pairs(0).Words1(0).Relations.Select(Function(r) r.Word).ToArray())
     End Sub
 
     <Fact>

@@ -117,13 +117,16 @@ Public Class Dictionary
         ''' </summary>
         Public Sub New(ByVal Pair As Xml.XmlElement, ByVal AdditionalPairsSaveTo As IList(Of TranslationPair))
             Dim foundW1 As Boolean = False
+            ' Only the pair's own words: those of a related pair inside it belong to that pair.
             For Each el As Xml.XmlElement In Pair.GetElementsByTagName("W1")
+                If el.ParentNode IsNot Pair Then Continue For
                 foundW1 = True
                 Words1.Add(New Word(el, CType(AdditionalPairsSaveTo, List(Of TranslationPair))))
             Next
             If Not foundW1 Then Throw New ImportException(String.Format(My.Resources.ThereMustBeAtLeast1InTranslationPair, "<W1>", "<" & MiscXML.tagPair & ">"))
             Dim foundW2 As Boolean = False
             For Each el As Xml.XmlElement In Pair.GetElementsByTagName("W2")
+                If el.ParentNode IsNot Pair Then Continue For
                 foundW2 = True
                 Words2.Add(New Word(el, CType(AdditionalPairsSaveTo, List(Of TranslationPair))))
             Next
@@ -244,16 +247,17 @@ Public Class Dictionary
             End Select
 
 
-            ' Only the first note element is used, searched at any depth.
-            Dim Ns As Xml.XmlNodeList = W.GetElementsByTagName(MiscXML.tagNote)
-            If Ns.Count > 0 Then Note = TextT.MTrim(Ns(0).InnerText, True)
+            ' Only the word's own first note element is used, not one of a related word inside it.
+            Dim Ns As Xml.XmlElement = W(MiscXML.tagNote)
+            If Ns IsNot Nothing Then Note = TextT.MTrim(Ns.InnerText, True)
 
-            ' A rel with a relw child records a plain word reference. Otherwise a relatedword is
-            ' parsed as an extra pair.
+            ' A rel with a relw child records a plain word reference. Otherwise a relatedword child
+            ' is parsed as an extra pair. The rel elements of the words inside it are theirs.
             For Each el As System.Xml.XmlElement In W.GetElementsByTagName(MiscXML.tagRel)
+                If el.ParentNode IsNot W Then Continue For
                 Dim rel As Xml.XmlElement
                 Try
-                    rel = CType(el.GetElementsByTagName(MiscXML.tagRelw).Item(0), Xml.XmlElement)
+                    rel = el(MiscXML.tagRelw)
                 Catch
                     Continue For
                 End Try
@@ -261,7 +265,7 @@ Public Class Dictionary
                     Relations.Add(New Relation(el.GetAttribute("rel"), TextT.MTrim(rel.GetAttribute("word"))))
 
                 Else
-                    rel = CType(el.FirstChild(MiscXML.tagRelatedWord), Xml.XmlElement)
+                    rel = el(MiscXML.tagRelatedWord)
                     If Not rel Is Nothing Then
                         Dim p As New TranslationPair(rel, AdditionalPairsSaveTo)
                         AdditionalPairsSaveTo.Add(p)

@@ -87,7 +87,9 @@ Namespace ImportExport.Simple
             ''' </summary>
             Public Sub New(ByVal Pair As XmlElement, ByVal AdditionalPairsSaveTo As IList(Of TranslationPair))
                 Dim AnyW1 = False
+                ' Only the pair's own words: those of a related pair inside it belong to that pair.
                 For Each W As XmlElement In Pair.GetElementsByTagName(tagW1)
+                    If W.ParentNode IsNot Pair Then Continue For
                     AnyW1 = True
                     Me.Words1.Add(New Word(W, AdditionalPairsSaveTo))
                 Next
@@ -95,6 +97,7 @@ Namespace ImportExport.Simple
 
                 Dim AnyW2 = False
                 For Each W As XmlElement In Pair.GetElementsByTagName(tagW2)
+                    If W.ParentNode IsNot Pair Then Continue For
                     AnyW2 = True
                     Me.Words2.Add(New Word(W, AdditionalPairsSaveTo))
                 Next
@@ -168,16 +171,18 @@ Namespace ImportExport.Simple
                     Case valPhrase : Me.Type = enmType.Phrase
                     Case Else : Me.Type = enmType.NA
                 End Select
-                ' Only the first <note> found at any depth is kept.
-                Dim notes = W.GetElementsByTagName(tagNote)
-                If notes.Count > 0 Then
-                    Me.Note = Tools.Text.Misc.MTrim(notes(0).InnerText, True)
+                ' Only the word's own first <note> is kept, not one of a related word inside it.
+                Dim notes = W(tagNote)
+                If notes IsNot Nothing Then
+                    Me.Note = Tools.Text.Misc.MTrim(notes.InnerText, True)
                 End If
+                ' The <rel> elements of the words of a related pair inside this word are theirs.
                 For Each rel As XmlElement In W.GetElementsByTagName(tagRel)
+                    If rel.ParentNode IsNot W Then Continue For
                     Dim relw As XmlElement
 
                     Try
-                        relw = rel.GetElementsByTagName(tagRelw).Item(0)
+                        relw = rel(tagRelw)
                     Catch
                         Continue For
                     End Try
@@ -188,7 +193,7 @@ Namespace ImportExport.Simple
                         'relative word
                         Me.Relations.Add(New Relation(rel.GetAttribute(attrRel), Tools.Text.Misc.MTrim(relw.GetAttribute(attrWord), False)))
                     Else
-                        relw = rel.FirstChild(tagRelatedWord)
+                        relw = rel(tagRelatedWord)
                         If Not relw Is Nothing Then
                             'relative TranslationPair
                             Dim p As New TranslationPair(relw, AdditionalPairsSaveTo)
