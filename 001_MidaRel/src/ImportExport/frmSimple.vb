@@ -674,6 +674,11 @@ Public Class frmSimple
     Private Sub bgwImport_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwImport.RunWorkerCompleted
         If e.Error IsNot Nothing Then
             MsgBox(String.Concat(My.Resources.ErrorDuringImport, vbNewLine, e.Error.Message), MsgBoxStyle.Critical, My.Resources.Error_)
+            ' The import was rolled back, so the wizard ends as aborted instead of showing it done.
+            Me.DialogResult = Windows.Forms.DialogResult.Abort
+            CurrentStep = 255
+            Me.Close()
+            Exit Sub
         Else
             Select Case CType(e.Result, Results)
                 Case Results.Aborted
