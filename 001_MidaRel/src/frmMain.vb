@@ -63,6 +63,8 @@ Public Class frmMain
         Dim vConnection As New Data.SqlServerCe.SqlCeConnection(My.Settings.ConnectionString)
         Try
             vConnection.Open()
+            ' Only a test: the file is not kept open.
+            vConnection.Close()
             Return True
         Catch vEx As Data.SqlServerCe.SqlCeException
             If MsgBox(String.Format(My.Resources.ErrorWhileTestingDatabaseConnection, vConnection.DataSource) & vbNewLine & _
@@ -82,6 +84,7 @@ Public Class frmMain
                             vConnection = New Data.SqlServerCe.SqlCeConnection(String.Format("Data Source ='{0}'", .FileName))
                             Try
                                 vConnection.Open()
+                                vConnection.Close()
                                 ' The chosen file is stored only after it has opened, so the next
                                 ' start connects to it directly.
                                 My.Settings.StorageLocation = enmDatabaseLocations.UserDefined
@@ -89,8 +92,8 @@ Public Class frmMain
                                 My.Settings.Save()
                                 Return True
                             Catch ex As Exception
-                                vEx = DirectCast(ex, Data.SqlServerCe.SqlCeException)
-                                MsgBox(My.Resources.ErrorWhileTestingConnectionToSelectedDatabase + vbNewLine + vEx.Message, MsgBoxStyle.Critical, String.Format(My.Resources.ErrorWithAppName, My.Application.Info.Title))
+                                ' The message shows the error from the chosen file, whatever its kind.
+                                MsgBox(My.Resources.ErrorWhileTestingConnectionToSelectedDatabase + vbNewLine + ex.Message, MsgBoxStyle.Critical, String.Format(My.Resources.ErrorWithAppName, My.Application.Info.Title))
                             End Try
                         Else
                             Return False

@@ -56,6 +56,8 @@ Partial Public Class frmMain
         Dim cn As New SqlCeConnection(My.Settings.ConnectionString)
         Try
             cn.Open()
+            ' Only a test: the file is not kept open.
+            cn.Close()
             Return True
         Catch ex As SqlCeException
             If MsgBox(String.Format(Resources.ErrorWhileTestingDatabaseConnection, cn.DataSource) & vbNewLine _
@@ -75,6 +77,7 @@ Partial Public Class frmMain
                         cn = New SqlCeConnection(String.Format("Data Source =""{0}""", OFD.FileName))
                         Try
                             cn.Open()
+                            cn.Close()
                             ' The location is saved only after the chosen file has actually
                             ' opened, so a bad pick is never remembered.
                             My.Settings.StorageLocation = enmDatabaseLocations.UserDefined
@@ -82,10 +85,9 @@ Partial Public Class frmMain
                             My.Settings.Save()
                             Return True
                         Catch exInner As Exception
-                            ' ex is reused so the message below shows the error from the chosen
-                            ' file rather than the first one.
-                            ex = CType(exInner, SqlCeException)
-                            MsgBox(ErrorWhileTestingConnectionToSelectedDatabase & vbNewLine & ex.Message, MsgBoxStyle.Critical, String.Format(Resources.ErrorWithAppName, My.Application.Info.Title))
+                            ' The message shows the error from the chosen file, whatever its kind,
+                            ' rather than the first one.
+                            MsgBox(ErrorWhileTestingConnectionToSelectedDatabase & vbNewLine & exInner.Message, MsgBoxStyle.Critical, String.Format(Resources.ErrorWithAppName, My.Application.Info.Title))
                         End Try
                     Else
                         Return False
@@ -480,7 +482,11 @@ Partial Public Class frmMain
                     Dim ic As Drawing.Icon
                     Try
                         ic = New Drawing.Icon(IcoPath.Path)
+                        ' The icon and the bitmap shown before are released; only the new bitmap is kept.
+                        Dim OldImage As Drawing.Image = tslWordInfo.Image
                         tslWordInfo.Image = ic.ToBitmap
+                        ic.Dispose()
+                        If OldImage IsNot Nothing Then OldImage.Dispose()
                     Catch exx As Exception
                         tslWordInfo.Image = Nothing
                     End Try
