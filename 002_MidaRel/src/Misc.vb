@@ -14,13 +14,13 @@ Module Misc
     Public Const Icons As String = "Icons"
     Public Const Emptysdf As String = "Empty.sdf"
 
-    Public MailMatch As New Regex("^[a-zA-z0-9]([a-zA-Z0-9\-_]\.?)*@[a-zA-z0-9]([a-zA-Z0-9\-_]\.?)*$", RegexOptions.Compiled Or RegexOptions.CultureInvariant Or RegexOptions.ExplicitCapture)
+    Public MailMatch As New Regex("^[a-zA-Z0-9]([a-zA-Z0-9\-_]\.?)*@[a-zA-Z0-9]([a-zA-Z0-9\-_]\.?)*$", RegexOptions.Compiled Or RegexOptions.CultureInvariant Or RegexOptions.ExplicitCapture)
 
     ''' <summary>
-    ''' Only http, https and ftp addresses are accepted. An optional path and query may follow the
-    ''' host.
+    ''' Only http, https and ftp addresses are accepted. An optional port, path and query may follow
+    ''' the host.
     ''' </summary>
-    Public WWWMatch As New Regex("^(https?|ftp)\://[a-zA-Z0-9]([a-zA-Z0-9\-_].?)*(/[^\?]*)?(\?.*)?$", RegexOptions.Compiled Or RegexOptions.CultureInvariant Or RegexOptions.ExplicitCapture)
+    Public WWWMatch As New Regex("^(https?|ftp)\://[a-zA-Z0-9]([a-zA-Z0-9\-_]\.?)*(\:[0-9]+)?(/[^\?]*)?(\?.*)?$", RegexOptions.Compiled Or RegexOptions.CultureInvariant Or RegexOptions.ExplicitCapture)
     Public VersionMatch As New Regex("^(0|([1-9][0-9]*))\.(0|([1-9][0-9]*))(\.(0|([1-9][0-9]*)))?(\.(0|([1-9][0-9]*)))?$", RegexOptions.Compiled Or RegexOptions.CultureInvariant) '1.0[.x[.x]]
 
     Public ReadOnly VInfo As String = My.Resources.Alpha
