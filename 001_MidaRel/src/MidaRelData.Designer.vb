@@ -2761,8 +2761,8 @@ Partial Public Class MidaRelData
 
         Public Function GetDictionary() As DictionaryRow
             If _DictionaryRow Is Nothing Then
-                Dim tblDic As New MidaRelDataTableAdapters.taDictionary
-                Dim tbl = tblDic.GetByID(Me.Dic)
+                Dim taDic As New MidaRelDataTableAdapters.taDictionary
+                Dim tbl = taDic.GetByID(Me.Dic)
                 If tbl.Rows.Count > 0 Then
                     _DictionaryRow = tbl.Rows(0)
                     Return tbl.Rows(0)
@@ -2784,12 +2784,12 @@ Partial Public Class MidaRelData
             End Get
         End Property
         Public Function GetTranslations() As WordDataTable
-            Dim tbl As New MidaRelDataTableAdapters.taWord
-            Return tbl.GetWordTranslations(Me.ID, Tools.VisualBasic.Interaction.iif(Me.Lang = 1, 2, 1))
+            Dim taW As New MidaRelDataTableAdapters.taWord
+            Return taW.GetWordTranslations(Me.ID, Tools.VisualBasic.Interaction.iif(Me.Lang = 1, 2, 1))
         End Function
         Public Function GetRelations(Type As ImportExport.enmRelation, Optional Back As Boolean = False) As WordDataTable
-            Dim tbl As New MidaRelDataTableAdapters.taWord
-            Return tbl.GetRelations(Me.ID, Type, Back)
+            Dim taW As New MidaRelDataTableAdapters.taWord
+            Return taW.GetRelations(Me.ID, Type, Back)
         End Function
     End Class
     

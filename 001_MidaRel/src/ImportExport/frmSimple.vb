@@ -220,9 +220,9 @@ Public Class frmSimple
     ''' Runs on the UI thread through Invoke. The dialog is returned after it closes, so the caller
     ''' can read its DialogResult and the new names.
     ''' </summary>
-    Private Function DicConfilct(ByVal ConflictWith As DictionaryDataTable) As frmDictionaryExists
-        DicConfilct = New frmDictionaryExists(ConflictWith)
-        DicConfilct.ShowDialog(Me)
+    Private Function DicConflict(ByVal ConflictWith As DictionaryDataTable) As frmDictionaryExists
+        DicConflict = New frmDictionaryExists(ConflictWith)
+        DicConflict.ShowDialog(Me)
     End Function
 
     ''' <summary>
@@ -257,9 +257,8 @@ Public Class frmSimple
                                       ByVal WK As System.ComponentModel.BackgroundWorker) As Results
         Dim sccn As New SqlCeConnection(ConnectionString)
         Dim sccmd, scIdentity, scWord1, scWord2, scRel, scWC, sclWf, sclWt, scRelation, scRC As SqlCeCommand
-        Dim sctw, scrr As SqlCeParameterCollection
         Dim sctr As SqlCeTransaction
-        Dim IconPath, imppp As Path
+        Dim IconPath, SourceIconPath As Path
         Dim DicID, Current As Integer
         Dim DT As DictionaryDataTable
         Dim taD As MidaRelDataTableAdapters.taDictionary
@@ -274,12 +273,11 @@ Public Class frmSimple
         Dim Wt1, Wt2 As ImportExport.Simple.Dictionary.Word
         Dim Rel As ImportExport.Simple.Dictionary.Relation
         Dim WR1, WR2 As Object
-        Dim ShouldICore As Boolean
+        Dim ShouldCopyIcon As Boolean
         Dim Paths, CoreDirPaths As Path()
         Dim IconNames As String()
-        Dim i2 As Integer
+        Dim i As Integer
         Dim ShouldCopy As Boolean
-        Dim ex2 As Exception
 
         sccn.Open()
 
@@ -296,7 +294,7 @@ Public Class frmSimple
             DT = taD.GetDictionaryByEitherName(Dic.Name1, Dic.Name2, Dic.NameE)
 
             If DT.Rows.Count > 0 Then
-                CnfDC = CType(Invoke(New dDicConflict(AddressOf DicConfilct), DT), frmDictionaryExists)
+                CnfDC = CType(Invoke(New dDicConflict(AddressOf DicConflict), DT), frmDictionaryExists)
 
                 ' On OK the user has supplied replacements, and all three names are overwritten
                 ' before the insert.
@@ -455,18 +453,16 @@ Public Class frmSimple
                     IDw1 = sclWf.ExecuteScalar
                     If IDw1 Is Nothing OrElse TypeOf IDw1 Is DBNull Then
                         'OK, lets add it
-                        sctw = scWord1.Parameters
-                        sctw("@Native").Value = W.Native
+                        scWord1.Parameters("@Native").Value = W.Native
                         ' Empty Latin and Note are stored as NULL, and enmType.NA is stored as a
                         ' NULL type.
-                        sctw("@Latin").Value = IIf(W.Latin = "", DBNull.Value, W.Latin)
+                        scWord1.Parameters("@Latin").Value = IIf(W.Latin = "", DBNull.Value, W.Latin)
                         If Not W.Type = enmType.NA Then
-                            sctw("@Type").Value = W.Type
+                            scWord1.Parameters("@Type").Value = W.Type
                         Else
-                            sctw("@Type").Value = DBNull.Value
+                            scWord1.Parameters("@Type").Value = DBNull.Value
                         End If
-                        sctw("@Note").Value = IIf(W.Note = "", DBNull.Value, W.Note)
-                        sctw = Nothing
+                        scWord1.Parameters("@Note").Value = IIf(W.Note = "", DBNull.Value, W.Note)
 
                         scWord1.ExecuteNonQuery()
 
@@ -486,16 +482,14 @@ Public Class frmSimple
                     IDw2 = sclWt.ExecuteScalar
                     If IDw2 Is Nothing OrElse TypeOf IDw2 Is DBNull Then
                         'Still no, lets add it
-                        sctw = scWord2.Parameters
-                        sctw("@Native").Value = W.Native
-                        sctw("@Latin").Value = IIf(W.Latin = "", DBNull.Value, W.Latin)
+                        scWord2.Parameters("@Native").Value = W.Native
+                        scWord2.Parameters("@Latin").Value = IIf(W.Latin = "", DBNull.Value, W.Latin)
                         If Not W.Type = enmType.NA Then
-                            sctw("@Type").Value = W.Type
+                            scWord2.Parameters("@Type").Value = W.Type
                         Else
-                            sctw("@Type").Value = DBNull.Value
+                            scWord2.Parameters("@Type").Value = DBNull.Value
                         End If
-                        sctw("@Note").Value = IIf(W.Note = "", DBNull.Value, W.Note)
-                        sctw = Nothing
+                        scWord2.Parameters("@Note").Value = IIf(W.Note = "", DBNull.Value, W.Note)
 
                         scWord2.ExecuteNonQuery()
 
@@ -538,10 +532,8 @@ Public Class frmSimple
             End With
 
             scRC = New SqlCeCommand("SELECT COUNT(*) FROM Relation WHERE [From]=@From AND [To]=@To", sccn, sctr)
-            scrr = scRC.Parameters
-            scrr.Add("@From", SqlDbType.BigInt)
-            scrr.Add("@To", SqlDbType.BigInt)
-            scrr = Nothing
+            scRC.Parameters.Add("@From", SqlDbType.BigInt)
+            scRC.Parameters.Add("@To", SqlDbType.BigInt)
 
             WK.ReportProgress(0, My.Resources.CreatingReferences)
 
@@ -597,20 +589,20 @@ Public Class frmSimple
             'Let's move icon, if there is any
             WK.ReportProgress(100, My.Resources.Finishing)
 
-            imppp = Dic.Path - 1 + Dic.ICO
+            SourceIconPath = Dic.Path - 1 + Dic.ICO
             IconPath = IconFolder + Dic.ICO
 
             ' The icon is copied only when ICO is a bare file name and that file exists beside the
             ' imported XML.
-            If IsIconName(Dic.ICO) AndAlso imppp.IsFile Then 'has icon
-                ShouldICore = True
+            If IsIconName(Dic.ICO) AndAlso SourceIconPath.IsFile Then 'has icon
+                ShouldCopyIcon = True
                 If IconPath.IsFile Then 'File already exists, overwrite?
-                    ShouldICore = ModalMsgBox(String.Format(My.Resources.ThisDictionaryContainsIconButIconWithSameNameAlreadyExistsWithinYourIconDirectory, Dic.ICO), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.OverwriteIcon) = MsgBoxResult.Yes
+                    ShouldCopyIcon = ModalMsgBox(String.Format(My.Resources.ThisDictionaryContainsIconButIconWithSameNameAlreadyExistsWithinYourIconDirectory, Dic.ICO), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.OverwriteIcon) = MsgBoxResult.Yes
                 End If
-                If ShouldICore Then
+                If ShouldCopyIcon Then
                     Try
                         ' A failed copy only shows a warning. The import still commits.
-                        imppp.Copy(IconPath, False)
+                        SourceIconPath.Copy(IconPath, False)
                     Catch ex As Exception
                         ModalMsgBox(My.Resources.CopyingOfDictionaryIconFailed & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, My.Resources.Error_)
                     End Try
@@ -624,17 +616,17 @@ Public Class frmSimple
                 Paths = New Path() {Dic.Path - 1 + Dic.Primary.ICO1, Dic.Path - 1 + Dic.Primary.ICO2}
                 CoreDirPaths = New Path() {Misc.IconFolder + Dic.Primary.ICO1, Misc.IconFolder + Dic.Primary.ICO2}
                 IconNames = New String() {Dic.Primary.ICO1, Dic.Primary.ICO2}
-                For i2 = 0 To Paths.Length - 1
-                    If IsIconName(IconNames(i2)) AndAlso Paths(i2).IsFile Then 'language icon
+                For i = 0 To Paths.Length - 1
+                    If IsIconName(IconNames(i)) AndAlso Paths(i).IsFile Then 'language icon
                         ShouldCopy = True
-                        If CoreDirPaths(i2).IsFile Then 'file already exists, overwrite?
-                            ShouldCopy = ModalMsgBox(String.Format(My.Resources.ThisDictionaryContainsLanguageIconButIconWithSameNameAlreadyExists, Paths(i2).FileName), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.OverwriteIcon) = MsgBoxResult.Yes
+                        If CoreDirPaths(i).IsFile Then 'file already exists, overwrite?
+                            ShouldCopy = ModalMsgBox(String.Format(My.Resources.ThisDictionaryContainsLanguageIconButIconWithSameNameAlreadyExists, Paths(i).FileName), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.OverwriteIcon) = MsgBoxResult.Yes
                         End If
                         If ShouldCopy Then
                             Try
-                                Paths(i2).Copy(CoreDirPaths(i2), False)
-                            Catch ex2
-                                ModalMsgBox(My.Resources.CopyingOfLanguageIconFailed & vbNewLine & ex2.Message, MsgBoxStyle.Critical, My.Resources.Error_)
+                                Paths(i).Copy(CoreDirPaths(i), False)
+                            Catch ex As Exception
+                                ModalMsgBox(My.Resources.CopyingOfLanguageIconFailed & vbNewLine & ex.Message, MsgBoxStyle.Critical, My.Resources.Error_)
                             End Try
                         End If
                     End If

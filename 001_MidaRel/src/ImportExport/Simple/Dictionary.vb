@@ -172,9 +172,9 @@ Namespace ImportExport.Simple
                     Case Else : Me.Type = enmType.NA
                 End Select
                 ' Only the word's own first <note> is kept, not one of a related word inside it.
-                Dim notes = W(tagNote)
-                If notes IsNot Nothing Then
-                    Me.Note = Tools.Text.Misc.MTrim(notes.InnerText, True)
+                Dim nodeNote = W(tagNote)
+                If nodeNote IsNot Nothing Then
+                    Me.Note = Tools.Text.Misc.MTrim(nodeNote.InnerText, True)
                 End If
                 ' The <rel> elements of the words of a related pair inside this word are theirs.
                 For Each rel As XmlElement In W.GetElementsByTagName(tagRel)
