@@ -5,7 +5,7 @@ Imports Tools
 Imports Tools.TextT.Validations
 Module Misc
     ''' <summary>
-    ''' Key looked up in the AppDomain data to find the database and icons for the Debug location.
+    ''' Key looked up in the AppDomain data to find the database and icons for the ProgramFiles location.
     ''' </summary>
     Public Const DataDirectory As String = "DataDirectory"
 
@@ -31,7 +31,7 @@ Module Misc
     ''' </summary>
     Public Function StorageLocation(ByVal Loc As enmDatabaseLocations, ByVal UserLoc As String) As String
         Select Case Loc
-            Case enmDatabaseLocations.AllUsersApplicationData
+            Case enmDatabaseLocations.Shared
                 If My.Application.IsNetworkDeployed Then
                     ' When network deployed, the file version of the calling assembly goes into
                     ' the path, falling back to the application version. Each version therefore
@@ -47,11 +47,11 @@ Module Misc
                 Else
                     Return IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData, MidaRelsdf)
                 End If
-            Case enmDatabaseLocations.Debug
+            Case enmDatabaseLocations.ProgramFiles
                 ' If DataDirectory is not set in the AppDomain, CStr yields Nothing and
                 ' IO.Path.Combine throws ArgumentNullException.
                 Return IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData(DataDirectory)), MidaRelsdf)
-            Case enmDatabaseLocations.User
+            Case enmDatabaseLocations.Private
                 If My.Application.IsNetworkDeployed Then
                     ' Late bound, so a runtime without ClickOnce (Mono) can still compile this method.
                     Return IO.Path.Combine(CObj(My.Application).Deployment.DataDirectory, MidaRelsdf)
@@ -69,7 +69,7 @@ Module Misc
     ''' </summary>
     Public Function IconsLocation(ByVal Loc As enmDatabaseLocations, ByVal UserLoc As String) As String
         Select Case Loc
-            Case enmDatabaseLocations.AllUsersApplicationData
+            Case enmDatabaseLocations.Shared
                 If My.Application.IsNetworkDeployed Then
                     Dim AttributesL As Reflection.AssemblyFileVersionAttribute() = CType(System.Reflection.Assembly.GetCallingAssembly.GetCustomAttributes(GetType(System.Reflection.AssemblyFileVersionAttribute), True), System.Reflection.AssemblyFileVersionAttribute())
                     Dim v As String
@@ -82,9 +82,9 @@ Module Misc
                 Else
                     Return IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData, Icons)
                 End If
-            Case enmDatabaseLocations.Debug
+            Case enmDatabaseLocations.ProgramFiles
                 Return IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData(DataDirectory)), Icons)
-            Case enmDatabaseLocations.User
+            Case enmDatabaseLocations.Private
                 If My.Application.IsNetworkDeployed Then
                     Return IO.Path.Combine(CObj(My.Application).Deployment.DataDirectory, Icons)
                 Else

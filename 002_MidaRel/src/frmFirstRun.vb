@@ -244,7 +244,7 @@ Public Class frmFirstRun
                     ElseIf My.Application.IsNetworkDeployed AndAlso IO.File.Exists(Misc.StorageLocation(enmDatabaseLocations.Private, "")) Then
                         source = Misc.StorageLocation(enmDatabaseLocations.Private, "")
                     Else
-                        source = CStr(New Path(AppDomain.CurrentDomain.GetData("DataDirectory").ToString()) + "Empty.sdf")
+                        source = CStr(New Path(AppDomain.CurrentDomain.GetData(Misc.DataDirectory).ToString()) + Misc.Emptysdf)
                     End If
                     Try
                         ' The target was just found missing, so the copy does not overwrite. Any

@@ -107,7 +107,7 @@ Partial Public Class frmMain
         Next
         If tscLanguages.Items.Count > 0 Then
             NoLangAvailableControlGroupEnabled = True
-            ' Selecting index 0 raises tscLanguages_TextChanged, which sets up the direction
+            ' Selecting index 0 raises tscLanguages_SelectedIndexChanged, which sets up the direction
             ' items, icons and window icon.
             tscLanguages.SelectedIndex = 0
             tslAction.Text = Ready
@@ -130,8 +130,8 @@ Partial Public Class frmMain
     End Property
 #End Region
 
-#Region " Combination Changed (tscLanguages_TextChanged) "
-    Private Sub tscLanguages_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscLanguages.SelectedIndexChanged
+#Region " Combination Changed (tscLanguages_SelectedIndexChanged) "
+    Private Sub tscLanguages_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscLanguages.SelectedIndexChanged
         ' Items.Clear in LoadCombinations leaves no pair selected.
         If tscLanguages.SelectedItem Is Nothing Then Exit Sub
         With CType(tscLanguages.SelectedItem, MidaRelData.CombinationRow)
@@ -266,8 +266,8 @@ Partial Public Class frmMain
             tvwMain.Nodes.Clear()
             NoNodeSelected()
             Dim Lang1Code As String
-            Dim Lng1ToNative As String
-            Dim Lng2ToNative As String
+            Dim FromLng As String
+            Dim ToLng As String
             ' Lang1Code stays the combination's first language whatever the direction, so
             ' "Lng1"/"Lng2" image keys always match their languages.
             With CType(tscLanguages.SelectedItem, MidaRelData.CombinationRow)
@@ -275,18 +275,18 @@ Partial Public Class frmMain
                 ' The direction only swaps which code is passed to the query as the search
                 ' language.
                 If tmiDir12.Checked Then
-                    Lng1ToNative = .Lang1Code
-                    Lng2ToNative = .Lang2Code
+                    FromLng = .Lang1Code
+                    ToLng = .Lang2Code
                 Else
-                    Lng1ToNative = .Lang2Code
-                    Lng2ToNative = .Lang1Code
+                    FromLng = .Lang2Code
+                    ToLng = .Lang1Code
                 End If
             End With
             Dim tbl As MidaRelData.WordDataTable
             If tsbNative.Checked Then
-                tbl = taWord.GetBySearch(Lng1ToNative, Lng2ToNative, ttxSearch.Text, SearchType)
+                tbl = taWord.GetBySearch(FromLng, ToLng, ttxSearch.Text, SearchType)
             Else
-                tbl = taWord.GetBySearchLatin(Lng1ToNative, Lng2ToNative, ttxSearch.Text, SearchType)
+                tbl = taWord.GetBySearchLatin(FromLng, ToLng, ttxSearch.Text, SearchType)
             End If
 
             For Each row As MidaRelData.WordRow In tbl
@@ -371,27 +371,27 @@ Partial Public Class frmMain
             tslAction.Text = Expanding
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
             stsStatus.Refresh()
-            Dim Lng1ToNative As String = CType(tscLanguages.SelectedItem, MidaRelData.CombinationRow).Lang1Code
+            Dim Lang1Code As String = CType(tscLanguages.SelectedItem, MidaRelData.CombinationRow).Lang1Code
             For Each node As TreeNode In e.Node.Nodes
                 ' Nodes that already have children are skipped, so expanding again adds no
                 ' duplicates. A word with no related entries is queried again on each expansion.
                 If node.Tag IsNot Nothing AndAlso TypeOf (node.Tag) Is MidaRelData.WordRow AndAlso node.Nodes.Count = 0 Then
                     With CType(node.Tag, MidaRelData.WordRow)
                         For Each trans As MidaRelData.WordRow In .GetTranslations()
-                            AddWord(node, trans, Lng1ToNative)
+                            AddWord(node, trans, Lang1Code)
                         Next
                         For Each Phrase As MidaRelData.WordRow In .GetRelations(enmRelation.Phrase, False)
-                            AddWord(node, Phrase, Lng1ToNative, "Phrase")
+                            AddWord(node, Phrase, Lang1Code, "Phrase")
                         Next
                         For Each SeeAlso As MidaRelData.WordRow In .GetRelations(enmRelation.SeeAlso, False)
-                            AddWord(node, SeeAlso, Lng1ToNative, "SeeAlso")
+                            AddWord(node, SeeAlso, Lang1Code, "SeeAlso")
                         Next
                         For Each PhrasesBack As MidaRelData.WordRow In .GetRelations(enmRelation.Phrase, True)
-                            AddWord(node, PhrasesBack, Lng1ToNative, "PhraseBack")
+                            AddWord(node, PhrasesBack, Lang1Code, "PhraseBack")
                         Next
 
                         For Each SeeAlsoBack As MidaRelData.WordRow In .GetRelations(enmRelation.SeeAlso, True)
-                            AddWord(node, SeeAlsoBack, Lng1ToNative, "SeeAlsoBack")
+                            AddWord(node, SeeAlsoBack, Lang1Code, "SeeAlsoBack")
                         Next
 
                     End With
@@ -418,54 +418,54 @@ Partial Public Class frmMain
                 Else
                     tslWordInfo.Text = .GetDictionary.Name2
                 End If
-                ' Word types 1 to 12 have a label. Any other value hides the label through the
-                ' check below.
+                ' Every word type but NA has a label. NA or any other value hides the label through
+                ' the check below.
                 Select Case .WordType
-                    Case 1
+                    Case enmType.Noun
                         tslType.Text = Noun_sh
                         tslType.ToolTipText = Noun
                         tslType.Image = Noun_img
-                    Case 2
+                    Case enmType.Adjective
                         tslType.Text = Adjective_sh
                         tslType.ToolTipText = Adjective
                         tslType.Image = Adjective_img
-                    Case 3
+                    Case enmType.Pronoun
                         tslType.Text = Pronoun_sh
                         tslType.ToolTipText = Pronoun
                         tslType.Image = Pronoun_img
-                    Case 4
+                    Case enmType.Numeral
                         tslType.Text = Numeral_sh
                         tslType.ToolTipText = Numeral
                         tslType.Image = Numeral_img
-                    Case 5
+                    Case enmType.Verb
                         tslType.Text = Verb_sh
                         tslType.ToolTipText = Verb
                         tslType.Image = Verb_img
-                    Case 6
+                    Case enmType.Adverb
                         tslType.Text = Adverb_sh
                         tslType.ToolTipText = Adverb
                         tslType.Image = Adverb_img
-                    Case 7
+                    Case enmType.Preposition
                         tslType.Text = Preposition_sh
                         tslType.ToolTipText = Preposition
                         tslType.Image = Preposition_img
-                    Case 8
+                    Case enmType.Conjuction
                         tslType.Text = Conjuction_sh
                         tslType.ToolTipText = Conjuction
                         tslType.Image = Conjuction_img
-                    Case 9
+                    Case enmType.Particle
                         tslType.Text = Particle_sh
                         tslType.ToolTipText = Particle
                         tslType.Image = Particle_img
-                    Case 10
+                    Case enmType.Interjection
                         tslType.Text = Interjection_sh
                         tslType.ToolTipText = Interjection
                         tslType.Image = Interjection_img
-                    Case 11
+                    Case enmType.Phrase
                         tslType.Text = Phrase_sh
                         tslType.ToolTipText = Phrase
                         tslType.Image = Phrase_img
-                    Case 12
+                    Case enmType.Article
                         tslType.Text = Article_sh
                         tslType.ToolTipText = Article
                         tslType.Image = Article_img
@@ -487,7 +487,7 @@ Partial Public Class frmMain
                         tslWordInfo.Image = ic.ToBitmap
                         ic.Dispose()
                         If OldImage IsNot Nothing Then OldImage.Dispose()
-                    Catch exx As Exception
+                    Catch
                         tslWordInfo.Image = Nothing
                     End Try
                 End If
@@ -516,13 +516,12 @@ Partial Public Class frmMain
             ' Read after the new item is checked, so the saved value is the new mode.
             My.Settings.SearchMode = SearchType
         End If
-        s = Nothing
     End Sub
 
     Private Property SearchType() As SearchMode
         Get
             ' When more than one item is checked, Contains wins, then Exact. With none checked,
-            ' Starts is the default.
+            ' Begins is the default.
             Select Case True
                 Case tmiSrchContains.Checked : Return SearchMode.Contains
                 Case tmiSrchExact.Checked : Return SearchMode.Exact
@@ -541,7 +540,7 @@ Partial Public Class frmMain
     End Property
 #End Region
 
-#Region " tssSearch_KeyDown (ttxSearch_KeyDown) "
+#Region " ttxSearch_KeyDown "
     Private Sub ttxSearch_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ttxSearch.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter

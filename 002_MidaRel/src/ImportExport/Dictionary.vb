@@ -118,28 +118,28 @@ Public Class Dictionary
         Public Sub New(ByVal Pair As Xml.XmlElement, ByVal AdditionalPairsSaveTo As IList(Of TranslationPair))
             Dim foundW1 As Boolean = False
             ' Only the pair's own words: those of a related pair inside it belong to that pair.
-            For Each el As Xml.XmlElement In Pair.GetElementsByTagName("W1")
+            For Each el As Xml.XmlElement In Pair.GetElementsByTagName(MiscXML.tagW1)
                 If el.ParentNode IsNot Pair Then Continue For
                 foundW1 = True
                 Words1.Add(New Word(el, CType(AdditionalPairsSaveTo, List(Of TranslationPair))))
             Next
             If Not foundW1 Then Throw New ImportException(String.Format(My.Resources.ThereMustBeAtLeast1InTranslationPair, "<W1>", "<" & MiscXML.tagPair & ">"))
             Dim foundW2 As Boolean = False
-            For Each el As Xml.XmlElement In Pair.GetElementsByTagName("W2")
+            For Each el As Xml.XmlElement In Pair.GetElementsByTagName(MiscXML.tagW2)
                 If el.ParentNode IsNot Pair Then Continue For
                 foundW2 = True
                 Words2.Add(New Word(el, CType(AdditionalPairsSaveTo, List(Of TranslationPair))))
             Next
             If Not foundW2 Then Throw New ImportException(String.Format(My.Resources.ThereMustBeAtLeast1InTranslationPair, "<W2>", "<" & MiscXML.tagPair & ">"))
 
-            For Each relEL As Xml.XmlElement In Pair.GetElementsByTagName("rel")
+            For Each relEL As Xml.XmlElement In Pair.GetElementsByTagName(MiscXML.tagRel)
                 ' Only rel elements directly under this pair are handled here. Deeper ones are
                 ' read by Word.
                 If relEL.ParentNode Is Pair Then
 
                     ' The relatedword element is parsed as a full pair, so it too needs W1 and W2.
                     ' It is stored in the shared list, not in this pair.
-                    Dim np As New TranslationPair(CType(relEL.GetElementsByTagName("relatedword")(0), Xml.XmlElement), AdditionalPairsSaveTo)
+                    Dim np As New TranslationPair(CType(relEL.GetElementsByTagName(MiscXML.tagRelatedWord)(0), Xml.XmlElement), AdditionalPairsSaveTo)
                     AdditionalPairsSaveTo.Add(np)
                     Dim Rel1 As New List(Of Relation)
                     For Each w As Word In np.Words1
@@ -217,7 +217,7 @@ Public Class Dictionary
 
             ' Matching is case-sensitive after trimming. A missing or unlisted type, such as
             ' "Noun", becomes NA.
-            Select Case W.GetAttribute("type").Trim
+            Select Case W.GetAttribute(MiscXML.valType).Trim
                 Case MiscXML.valNoun
                     Me.Type = enmType.Noun
                 Case MiscXML.valAdj
@@ -248,8 +248,8 @@ Public Class Dictionary
 
 
             ' Only the word's own first note element is used, not one of a related word inside it.
-            Dim Ns As Xml.XmlElement = W(MiscXML.tagNote)
-            If Ns IsNot Nothing Then Note = TextT.MTrim(Ns.InnerText, True)
+            Dim NoteEl As Xml.XmlElement = W(MiscXML.tagNote)
+            If NoteEl IsNot Nothing Then Note = TextT.MTrim(NoteEl.InnerText, True)
 
             ' A rel with a relw child records a plain word reference. Otherwise a relatedword child
             ' is parsed as an extra pair. The rel elements of the words inside it are theirs.
@@ -262,7 +262,7 @@ Public Class Dictionary
                     Continue For
                 End Try
                 If Not rel Is Nothing Then
-                    Relations.Add(New Relation(el.GetAttribute("rel"), TextT.MTrim(rel.GetAttribute("word"))))
+                    Relations.Add(New Relation(el.GetAttribute(MiscXML.attrRel), TextT.MTrim(rel.GetAttribute(MiscXML.attrWord))))
 
                 Else
                     rel = el(MiscXML.tagRelatedWord)
@@ -273,12 +273,12 @@ Public Class Dictionary
                         ' For any other element name the pair is still stored, but no relation is
                         ' added.
                         If W.Name = MiscXML.tagW1 Then
-                            For Each np As Word In p.Words1
-                                Relations.Add(New Relation(el.GetAttribute("rel"), np.Native))
+                            For Each relword As Word In p.Words1
+                                Relations.Add(New Relation(el.GetAttribute(MiscXML.attrRel), relword.Native))
                             Next
                         ElseIf W.Name = MiscXML.tagW2 Then
-                            For Each np As Word In p.Words2
-                                Relations.Add(New Relation(el.GetAttribute("rel"), np.Native))
+                            For Each relword As Word In p.Words2
+                                Relations.Add(New Relation(el.GetAttribute(MiscXML.attrRel), relword.Native))
                             Next
                         End If
                     End If

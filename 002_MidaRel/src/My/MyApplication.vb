@@ -5,7 +5,7 @@ Namespace My
 		Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
         ' This runs first so any connection string using |DataDirectory| resolves to the AppData
         ' folder beside the executable.
-        AppDomain.CurrentDomain.SetData("DataDirectory", IO.Path.Combine(My.Application.Info.DirectoryPath, "AppData"))
+        AppDomain.CurrentDomain.SetData(Misc.DataDirectory, IO.Path.Combine(My.Application.Info.DirectoryPath, "AppData"))
 
         Dim Install As Boolean
         If My.Settings.AppVersion Is Nothing Then
