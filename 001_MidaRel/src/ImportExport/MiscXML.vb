@@ -65,9 +65,9 @@ Friend Module MiscXML
     Public Const valPron As String = "pron"
     Public Const valSeealso As String = "seealso"
     ''' <summary>
-    ''' Used as the attribute name that holds a word's part of speech, not as a value.
+    ''' The attribute that holds a word's part of speech.
     ''' </summary>
-    Public Const valType As String = "type"
+    Public Const attrType As String = "type"
     Public Const valVerb As String = "verb"
 #End Region
 End Module

@@ -157,7 +157,7 @@ Namespace ImportExport.Simple
                 Me.Native = Tools.Text.Misc.MTrim(W.GetAttribute(attrN), False)
                 If Native = "" Then Throw New ImportException(String.Format(My.Resources.AttributeMissingOrEmpty, attrN))
                 Me.Latin = Tools.Text.Misc.MTrim(W.GetAttribute(attrL), False)
-                Select Case W.GetAttribute(valType).Trim
+                Select Case W.GetAttribute(attrType).Trim
                     Case valNoun : Me.Type = enmType.Noun
                     Case valAdj : Me.Type = enmType.Adjective
                     Case valPron : Me.Type = enmType.Pronoun
