@@ -217,7 +217,7 @@ Public Class Dictionary
 
             ' Matching is case-sensitive after trimming. A missing or unlisted type, such as
             ' "Noun", becomes NA.
-            Select Case W.GetAttribute(MiscXML.valType).Trim
+            Select Case W.GetAttribute(MiscXML.attrType).Trim
                 Case MiscXML.valNoun
                     Me.Type = enmType.Noun
                 Case MiscXML.valAdj

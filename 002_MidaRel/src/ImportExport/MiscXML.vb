@@ -64,7 +64,7 @@ Friend Module MiscXML
     Public Const valPrep As String = "prep"
     Public Const valPron As String = "pron"
     Public Const valSeealso As String = "seealso"
-    Public Const valType As String = "type"
+    Public Const attrType As String = "type"
     Public Const valVerb As String = "verb"
 
     Public Const valArt As String = "art"
