@@ -36,10 +36,10 @@ Module Misc
                     ' When network deployed, the file version of the calling assembly goes into
                     ' the path, falling back to the application version. Each version therefore
                     ' gets its own database file.
-                    Dim AttributesL As Reflection.AssemblyFileVersionAttribute() = CType(System.Reflection.Assembly.GetCallingAssembly.GetCustomAttributes(GetType(System.Reflection.AssemblyFileVersionAttribute), True), System.Reflection.AssemblyFileVersionAttribute())
+                    Dim FileVersionAttributes As Reflection.AssemblyFileVersionAttribute() = CType(System.Reflection.Assembly.GetCallingAssembly.GetCustomAttributes(GetType(System.Reflection.AssemblyFileVersionAttribute), True), System.Reflection.AssemblyFileVersionAttribute())
                     Dim v As String
-                    If Not AttributesL Is Nothing AndAlso AttributesL.Length > 0 Then
-                        v = AttributesL(0).Version
+                    If Not FileVersionAttributes Is Nothing AndAlso FileVersionAttributes.Length > 0 Then
+                        v = FileVersionAttributes(0).Version
                     Else
                         v = My.Application.Info.Version.ToString
                     End If
@@ -71,10 +71,10 @@ Module Misc
         Select Case Loc
             Case enmDatabaseLocations.Shared
                 If My.Application.IsNetworkDeployed Then
-                    Dim AttributesL As Reflection.AssemblyFileVersionAttribute() = CType(System.Reflection.Assembly.GetCallingAssembly.GetCustomAttributes(GetType(System.Reflection.AssemblyFileVersionAttribute), True), System.Reflection.AssemblyFileVersionAttribute())
+                    Dim FileVersionAttributes As Reflection.AssemblyFileVersionAttribute() = CType(System.Reflection.Assembly.GetCallingAssembly.GetCustomAttributes(GetType(System.Reflection.AssemblyFileVersionAttribute), True), System.Reflection.AssemblyFileVersionAttribute())
                     Dim v As String
-                    If Not AttributesL Is Nothing AndAlso AttributesL.Length > 0 Then
-                        v = AttributesL(0).Version
+                    If Not FileVersionAttributes Is Nothing AndAlso FileVersionAttributes.Length > 0 Then
+                        v = FileVersionAttributes(0).Version
                     Else
                         v = My.Application.Info.Version.ToString
                     End If

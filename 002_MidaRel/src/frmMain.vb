@@ -290,30 +290,30 @@ Partial Public Class frmMain
             End If
 
             For Each row As MidaRelData.WordRow In tbl
-                Dim t1 As TreeNode = tvwMain.Nodes.Add(If(row.Latin <> "" AndAlso Not tsbNative.Checked, row.Latin, row.Native))
-                t1.ImageKey = If(row.LngCode = Lang1Code, "Lng1", "Lng2")
-                t1.SelectedImageKey = t1.ImageKey
-                t1.Tag = row
+                Dim WordNode As TreeNode = tvwMain.Nodes.Add(If(row.Latin <> "" AndAlso Not tsbNative.Checked, row.Latin, row.Native))
+                WordNode.ImageKey = If(row.LngCode = Lang1Code, "Lng1", "Lng2")
+                WordNode.SelectedImageKey = WordNode.ImageKey
+                WordNode.Tag = row
 
                 ' Child order is translations, phrases, see-also, then back-phrases and
                 ' back-see-also. tvwMain_AfterExpand builds the same order and must stay in step.
                 For Each trans As MidaRelData.WordRow In row.GetTranslations
-                    AddWord(t1, trans, Lang1Code)
+                    AddWord(WordNode, trans, Lang1Code)
                 Next
 
                 For Each Phrase As MidaRelData.WordRow In row.GetRelations(enmRelation.Phrase, False)
-                    AddWord(t1, Phrase, Lang1Code, "Phrase")
+                    AddWord(WordNode, Phrase, Lang1Code, "Phrase")
                 Next
 
                 For Each SeeAlso As MidaRelData.WordRow In row.GetRelations(enmRelation.SeeAlso, False)
-                    AddWord(t1, SeeAlso, Lang1Code, "SeeAlso")
+                    AddWord(WordNode, SeeAlso, Lang1Code, "SeeAlso")
                 Next
                 For Each PhrasesBack As MidaRelData.WordRow In row.GetRelations(enmRelation.Phrase, True)
-                    AddWord(t1, PhrasesBack, Lang1Code, "PhraseBack")
+                    AddWord(WordNode, PhrasesBack, Lang1Code, "PhraseBack")
                 Next
 
                 For Each SeeAlsoBack As MidaRelData.WordRow In row.GetRelations(enmRelation.SeeAlso, True)
-                    AddWord(t1, SeeAlsoBack, Lang1Code, "SeeAlsoBack")
+                    AddWord(WordNode, SeeAlsoBack, Lang1Code, "SeeAlsoBack")
                 Next
             Next
 

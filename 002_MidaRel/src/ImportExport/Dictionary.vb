@@ -26,12 +26,12 @@ Public Class Dictionary
 
         Try
             If Not ReportProgress Is Nothing AndAlso ReportProgress.WorkerReportsProgress Then ReportProgress.ReportProgress(0, My.Resources.LoadingDictionaryInformations)
-            Dim r As Xml.XmlElement = doc.DocumentElement
-            If Not r.Name = MiscXML.tagDictionary Then Throw New ImportException(String.Format(My.Resources.errRootMustBe, "<" & MiscXML.tagDictionary & ">"))
+            Dim root As Xml.XmlElement = doc.DocumentElement
+            If Not root.Name = MiscXML.tagDictionary Then Throw New ImportException(String.Format(My.Resources.errRootMustBe, "<" & MiscXML.tagDictionary & ">"))
             ' GetElementsByTagName searches all descendants, so the first info element at any
             ' depth is used. If there is none, the Nothing that results fails on the next line and
             ' is wrapped by the catch.
-            Dim Info As Xml.XmlElement = CType(r.GetElementsByTagName(MiscXML.tagInfo)(0), Xml.XmlElement)
+            Dim Info As Xml.XmlElement = CType(root.GetElementsByTagName(MiscXML.tagInfo)(0), Xml.XmlElement)
             If Not Info.Name = MiscXML.tagInfo Then Throw New ImportException(String.Format(My.Resources.errFirstChildMustBe, "<" & MiscXML.tagDictionary & ">", "<" & MiscXML.tagInfo & ">"))
 
             ImportInfo(Info)
@@ -46,7 +46,7 @@ Public Class Dictionary
 
             If Not ReportProgress Is Nothing AndAlso ReportProgress.WorkerReportsProgress Then ReportProgress.ReportProgress(0, My.Resources.LoadingTranslationPairs)
             ' This also matches pair elements at any depth, not only direct children of the root.
-            Dim Pairs As Xml.XmlNodeList = r.GetElementsByTagName(MiscXML.tagPair)
+            Dim Pairs As Xml.XmlNodeList = root.GetElementsByTagName(MiscXML.tagPair)
             Dim i As Int32 = 0
             For Each el As Xml.XmlElement In Pairs
                 i += 1
